@@ -40,6 +40,15 @@ Partial Class frmMain
         MoreInfoShow(LanguageText(43))
     End Sub
 
+    ' The language table has no slot for these two, so their help is in English.
+    Private Sub chkDisablePagingExecutive_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDisablePagingExecutive.MouseHover
+        MoreInfoShow("Page System Code to HDD: when ticked, Windows may page drivers and system code out to the page file. Unticked keeps them in RAM, which saves page file writes when there is plenty of RAM.")
+    End Sub
+
+    Private Sub chkAlwaysUnloadDLL_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAlwaysUnloadDLL.MouseHover
+        MoreInfoShow("Don't Instantly Unload DLL Files: sets AlwaysUnloadDLL, which tells Windows Explorer whether to unload program libraries (DLL files) from memory as soon as the programs that used them close.")
+    End Sub
+
     Private Sub chkXPSystemRestore_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles chkXPSystemRestore.MouseMove
         MoreInfoShow(LanguageText(44))
     End Sub

@@ -588,6 +588,38 @@ Partial Friend Class frmMain
         End If
     End Sub
 
+    Private Sub chkAdvancedWHibernation_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkAdvancedWHibernation.CheckedChanged
+        If DontSave = True Then Exit Sub
+        Try
+            Dim HibState As String = If(chkAdvancedWHibernation.Checked, "on", "off")
+            ' Saved where GetAdvancedCurrent reads it back.
+            SaveSetting("SSDMan", "Settings", "HibSetup", CStr(chkAdvancedWHibernation.Checked))
+            Shell("powercfg.exe -h " & HibState, AppWinStyle.Hide)
+            CurrentStatus("Windows Hibernation set to: " & HibState)
+        Catch ex As Exception
+            GeneralError("chkAdvancedWHibernation_CheckedChanged", ex)
+        End Try
+    End Sub
+
+    Private Sub chkAdvancedTRIMDisable_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkAdvancedTRIMDisable.CheckedChanged
+        If DontSave = True Then Exit Sub
+        Try
+            Dim TRIMDisable As Integer = If(chkAdvancedTRIMDisable.Checked, 1, 0)
+            Shell("fsutil behavior set DisableDeleteNotify " & TRIMDisable, AppWinStyle.Hide)
+            CurrentStatus("DisableDeleteNotify set to: " & TRIMDisable)
+        Catch ex As Exception
+            GeneralError("chkAdvancedTRIMDisable_CheckedChanged", ex)
+        End Try
+        ' As in TRIMDetect, TRIM Optimization is offered only while TRIM is on.
+        cmdTRIMTrigger.Enabled = Not chkAdvancedTRIMDisable.Checked
+    End Sub
+
+    Private Sub cmdTRIMTrigger_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdTRIMTrigger.Click
+        Using TRIMManager As New dialogTRIM
+            TRIMManager.ShowDialog(Me)
+        End Using
+    End Sub
+
 #End Region
 
 End Class
