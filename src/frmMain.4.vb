@@ -99,7 +99,7 @@ Partial Friend Class frmMain
 
         'Get Clear PageFiles from the reg
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("clearPageFileAtShutdown", "0")
+            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("ClearPageFileAtShutdown", "0")
         Catch ex As Exception
             '  Nothing for now
         Finally
