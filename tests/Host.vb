@@ -1,4 +1,12 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+''' <summary>All tests run in this one collection, one after another; at its end the host stops.</summary>
+<CollectionDefinition("Desktop")>
+Public Class Desktop
+    Implements ICollectionFixture(Of Desktop), IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Host.Stop()
+    End Sub
+End Class
 
 ''' <summary>
 ''' What the tests share, set up once a process as the start command sets up the program: a private
@@ -16,6 +24,7 @@ Module Host
     Public ReadOnly StubState As String = Path.Combine(Path.GetTempPath(), "ssdtweaker-tests-" & Process.GetCurrentProcess().Id)
     Public ReadOnly LicenceRequests As New List(Of String)
     Private UiControl As Control
+    Private Licence As Process
 
     Private Sub Start()
         If UiControl IsNot Nothing Then Return
@@ -37,7 +46,7 @@ Module Host
         Probe.Start()
         Dim Port As Integer = CType(Probe.LocalEndpoint, Net.IPEndPoint).Port
         Probe.Stop()
-        Dim Licence As Process = Process.Start(New ProcessStartInfo("python3", "licence-server.py " & Port) With {
+        Licence = Process.Start(New ProcessStartInfo("python3", "licence-server.py " & Port) With {
             .WorkingDirectory = Stubs, .UseShellExecute = False, .RedirectStandardError = True})
         AddHandler Licence.ErrorDataReceived, Sub(s, e)
                                                   SyncLock LicenceRequests
@@ -45,7 +54,6 @@ Module Host
                                                   End SyncLock
                                               End Sub
         Licence.BeginErrorReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Licence.Kill()
         For Try_ As Integer = 1 To 100
             Try
                 Using Client As New Net.Sockets.TcpClient("127.0.0.1", Port)
@@ -69,6 +77,12 @@ Module Host
         Ui.SetApartmentState(ApartmentState.STA)
         Ui.Start()
         Ready.WaitOne()
+    End Sub
+
+    Sub [Stop]()
+        If Licence Is Nothing Then Return
+        Licence.Kill()
+        Directory.Delete(StubState, True)
     End Sub
 
     ''' <summary>Runs Work on the UI thread; its failures come back to the test.</summary>
@@ -139,13 +153,33 @@ Module Host
         Return Seen
     End Function
 
+    ''' <summary>The command lines the sc.exe, powercfg.exe and control.exe stand-ins recorded.</summary>
+    Function Commands() As String()
+        Dim Log As String = Path.Combine(StubState, "commands.log")
+        Return If(File.Exists(Log), File.ReadAllLines(Log), New String() {})
+    End Function
+
+    Sub ClearCommands()
+        File.Delete(Path.Combine(StubState, "commands.log"))
+    End Sub
+
+    ''' <summary>Waits for a stand-in started through Shell, which does not wait, to record Line.</summary>
+    Sub WaitForCommand(ByVal Line As String)
+        WaitFor(Function() Commands().Contains(Line))
+    End Sub
+
     Sub SetMachineValue(ByVal Key As String, ByVal Name As String, ByVal Value As Integer)
         Start()
         Registry.LocalMachine.CreateSubKey(Key).SetValue(Name, Value)
     End Sub
 
-    Function MachineValue(ByVal Key As String, ByVal Name As String) As Object
-        Return Registry.LocalMachine.OpenSubKey(Key).GetValue(Name)
+    Sub SetSetting(ByVal Name As String, ByVal Value As String)
+        Start()
+        SaveSetting("SSDMan", "Settings", Name, Value)
+    End Sub
+
+    Function MachineValue(ByVal Key As String, ByVal Name As String) As Integer
+        Return CInt(Registry.LocalMachine.OpenSubKey(Key).GetValue(Name))
     End Function
 
 End Module

@@ -1,3 +1,4 @@
+<Collection("Desktop")>
 Public Class StartTests
 
     <Fact>
