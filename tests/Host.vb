@@ -26,8 +26,31 @@ Module Host
     Private UiControl As Control
     Private Licence As Process
 
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Function XOpenDisplay(ByVal Name As String) As IntPtr
+    End Function
+
     Private Sub Start()
         If UiControl IsNot Nothing Then Return
+        ' Windows Forms opens the display once and for good; its first try sometimes fails on a
+        ' fresh Xvfb (EAGAIN). A connection of our own, kept open, is made first until it succeeds.
+        For Try_ As Integer = 1 To 50
+            If XOpenDisplay(Nothing) <> IntPtr.Zero Then Exit For
+            Thread.Sleep(100)
+        Next
+        Dim Ready As New ManualResetEvent(False)
+        Dim Ui As New Thread(Sub()
+                                 Dim Owner As New Control()
+                                 Owner.CreateControl()
+                                 UiControl = Owner
+                                 Ready.Set()
+                                 Application.Run()
+                             End Sub)
+        Ui.IsBackground = True
+        Ui.SetApartmentState(ApartmentState.STA)
+        Ui.Start()
+        Ready.WaitOne()
+
         Dim Root As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until Directory.Exists(Path.Combine(Root, "stubs"))
             Root = Path.GetDirectoryName(Root.TrimEnd("/"c))
@@ -64,19 +87,6 @@ Module Host
             End Try
         Next
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
-
-        Dim Ready As New ManualResetEvent(False)
-        Dim Ui As New Thread(Sub()
-                                 Dim Owner As New Control()
-                                 Owner.CreateControl()
-                                 UiControl = Owner
-                                 Ready.Set()
-                                 Application.Run()
-                             End Sub)
-        Ui.IsBackground = True
-        Ui.SetApartmentState(ApartmentState.STA)
-        Ui.Start()
-        Ready.WaitOne()
     End Sub
 
     Sub [Stop]()
