@@ -17,6 +17,13 @@ Public Class TweakTests
         SetMachineValue(FileSystem, "NtfsDisableLastAccessUpdate", LastAccess)
     End Sub
 
+    ''' <summary>The values SetTweaks sets, in its order.</summary>
+    Private Shared Function Tweaks() As Integer()
+        Return {MachineValue(Prefetch, "EnablePrefetcher"), MachineValue(Prefetch, "EnableSuperfetch"), MachineValue(Prefetch, "EnableBootTrace"),
+                MachineValue(Memory, "LargeSystemCache"), MachineValue(FileSystem, "NtfsMemoryUsage"),
+                MachineValue(FileSystem, "NtfsDisable8dot3NameCreation"), MachineValue(FileSystem, "NtfsDisableLastAccessUpdate")}
+    End Function
+
     <Fact>
     Public Sub PrefetcherAndSuperfetchWriteTheirValues()
         SetTweaks(3, 3, 0, 0, 1, 0, 0)
@@ -90,15 +97,9 @@ Public Class TweakTests
         ClearCommands()
         Dim Seen As List(Of String) = Dialogs(Sub() Main.cmdAutoTweak.PerformClick(), DialogResult.No)
         Assert.Equal(Language(15), Seen.Last())
-        Assert.Equal(0, MachineValue(Prefetch, "EnablePrefetcher"))
-        Assert.Equal(0, MachineValue(Prefetch, "EnableSuperfetch"))
-        Assert.Equal(0, MachineValue(Prefetch, "EnableBootTrace"))
+        Assert.Equal({0, 0, 0, 1, 2, 1, 1}, Tweaks())
         ' The page file box stands in the Pro frame, disabled in the free edition.
         Assert.Equal(1, MachineValue(Memory, "ClearPageFileAtShutdown"))
-        Assert.Equal(1, MachineValue(Memory, "LargeSystemCache"))
-        Assert.Equal(2, MachineValue(FileSystem, "NtfsMemoryUsage"))
-        Assert.Equal(1, MachineValue(FileSystem, "NtfsDisable8dot3NameCreation"))
-        Assert.Equal(1, MachineValue(FileSystem, "NtfsDisableLastAccessUpdate"))
         WaitForCommand("sc.exe config WSearch start= disabled")
         WaitForCommand("sc.exe config CiSvc start= disabled")
         WaitForCommand("sc.exe config srservice start= disabled")
@@ -113,13 +114,9 @@ Public Class TweakTests
         OnUi(Sub() Main.chkIndexService.CheckState = CheckState.Unchecked)
         Dim Seen As List(Of String) = Dialogs(Sub() Main.cmdDefault.PerformClick(), DialogResult.No)
         Assert.Equal(Language(15), Seen.Last())
-        Assert.Equal(3, MachineValue(Prefetch, "EnablePrefetcher"))
-        Assert.Equal(3, MachineValue(Prefetch, "EnableSuperfetch"))
+        ' Boot tracing is left as it was.
+        Assert.Equal({3, 3, 0, 0, 1, 0, 0}, Tweaks())
         Assert.Equal(1, MachineValue(Memory, "ClearPageFileAtShutdown"))
-        Assert.Equal(0, MachineValue(Memory, "LargeSystemCache"))
-        Assert.Equal(1, MachineValue(FileSystem, "NtfsMemoryUsage"))
-        Assert.Equal(0, MachineValue(FileSystem, "NtfsDisable8dot3NameCreation"))
-        Assert.Equal(0, MachineValue(FileSystem, "NtfsDisableLastAccessUpdate"))
         WaitForCommand("sc.exe config WSearch start= auto")
         WaitForCommand("sc.exe start WSearch")
     End Sub
