@@ -17,9 +17,10 @@ Public Class dialogTRIM
         txtOutput.Text = Replace(txtOutput.Text, "Press Run to start the process.", "")
         ' The first three characters of the list item, such as "C:\", must match
         ' DriveInfo.RootDirectory text exactly, or the space lookups find no drive and return 0.
+        ' Disabled before the run, so a click while DoEvents pumps messages cannot start another.
+        OK_Button.Enabled = False
         MakeTRIMFile(Microsoft.VisualBasic.Left(cboDriveList.Text, 3))
         Cancel_Button.Text = "Close"
-        OK_Button.Enabled = False
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
@@ -29,7 +30,7 @@ Public Class dialogTRIM
 
 
     Private Sub cboDriveList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDriveList.SelectedIndexChanged
-        ' Re-enables Run, which is disabled after each run.
+        ' Re-enables Run, which is disabled from the start of each run.
         OK_Button.Enabled = True
         txtOutput.Clear()
         GetDriveSerialNumbers()
@@ -60,6 +61,7 @@ Public Class dialogTRIM
         Dim tmp2 As String = DriveLetter & "TRIM_Fill2" & ".tmp"
         Dim tmp3 As String = DriveLetter & "TRIM_Fill3" & ".tmp"
         Dim tmp4 As String = DriveLetter & "TRIM_Fill4" & ".tmp"
+        Dim TRIMFailed As Boolean = False
 
         Try
             If (File.Exists(tmp1)) Then File.Delete(tmp1)
@@ -79,15 +81,17 @@ Public Class dialogTRIM
         Try
             AddOutputText("Writing TRIM Data....25%")
             ' CreateNew throws if the file already exists, which is why leftover files are deleted
-            ' first; the empty Catch then skips this step silently.
-            Dim fsTRIM1 As New FileStream(tmp1, FileMode.CreateNew)
-            ' Each file is sized by seeking past its end and writing one byte, so its length is
-            ' offset plus one. Free space is read again each time, so each file takes half of what
-            ' is left: 10,000 MB gives about 5,000 MB, then 2,500 MB, then 1,250 MB.
-            fsTRIM1.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024 / 2, SeekOrigin.Begin)
-            fsTRIM1.WriteByte(0)
-            fsTRIM1.Close()
+            ' first; the Catch then reports the error and the step is skipped.
+            Using fsTRIM1 As New FileStream(tmp1, FileMode.CreateNew)
+                ' Each file is sized by seeking past its end and writing one byte, so its length is
+                ' offset plus one. Free space is read again each time, so each file takes half of what
+                ' is left: 10,000 MB gives about 5,000 MB, then 2,500 MB, then 1,250 MB.
+                fsTRIM1.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024 / 2, SeekOrigin.Begin)
+                fsTRIM1.WriteByte(0)
+            End Using
         Catch ex As Exception
+            AddOutputText("ERROR: " & ex.Message)
+            TRIMFailed = True
         End Try
         ' Lets pending paint and input messages run before the one-second pause.
         Application.DoEvents()
@@ -95,50 +99,62 @@ Public Class dialogTRIM
 
         Try
             AddOutputText("Writing TRIM Data....50%")
-            Dim fsTRIM2 As New FileStream(tmp2, FileMode.CreateNew)
-            fsTRIM2.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024 / 2, SeekOrigin.Begin)
-            fsTRIM2.WriteByte(0)
-            fsTRIM2.Close()
+            Using fsTRIM2 As New FileStream(tmp2, FileMode.CreateNew)
+                fsTRIM2.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024 / 2, SeekOrigin.Begin)
+                fsTRIM2.WriteByte(0)
+            End Using
         Catch ex As Exception
+            AddOutputText("ERROR: " & ex.Message)
+            TRIMFailed = True
         End Try
         Application.DoEvents()
         Thread.Sleep(1000)
 
         Try
             AddOutputText("Writing TRIM Data....75%")
-            Dim fsTRIM3 As New FileStream(tmp3, FileMode.CreateNew)
-            fsTRIM3.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024 / 2, SeekOrigin.Begin)
-            fsTRIM3.WriteByte(0)
-            fsTRIM3.Close()
+            Using fsTRIM3 As New FileStream(tmp3, FileMode.CreateNew)
+                fsTRIM3.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024 / 2, SeekOrigin.Begin)
+                fsTRIM3.WriteByte(0)
+            End Using
         Catch ex As Exception
+            AddOutputText("ERROR: " & ex.Message)
+            TRIMFailed = True
         End Try
         Application.DoEvents()
         Thread.Sleep(1000)
 
         Try
             AddOutputText("Writing TRIM Data....100%")
-            Dim fsTRIM4 As New FileStream(tmp4, FileMode.CreateNew)
-            ' The last file seeks to the full remaining free space rather than half, to take what
-            ' the first three left.
-            fsTRIM4.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024, SeekOrigin.Begin)
-            fsTRIM4.WriteByte(0)
-            fsTRIM4.Close()
+            Using fsTRIM4 As New FileStream(tmp4, FileMode.CreateNew)
+                ' The last file seeks to the full remaining free space rather than half, to take what
+                ' the first three left.
+                fsTRIM4.Seek(GetFreeSpace(DriveLetter) * 1024 * 1024, SeekOrigin.Begin)
+                fsTRIM4.WriteByte(0)
+            End Using
         Catch ex As Exception
+            AddOutputText("ERROR: " & ex.Message)
+            TRIMFailed = True
         End Try
         Application.DoEvents()
         Thread.Sleep(1000)
 
-        Try
-            AddOutputText("Freeing TRIM Data....")
-            If (File.Exists(tmp1)) Then File.Delete(tmp1)
-            If (File.Exists(tmp2)) Then File.Delete(tmp2)
-            If (File.Exists(tmp3)) Then File.Delete(tmp3)
-            If (File.Exists(tmp4)) Then File.Delete(tmp4)
-        Catch ex As Exception
-        End Try
+        AddOutputText("Freeing TRIM Data....")
+        ' Each file is deleted in its own Try, so one that fails leaves the others to be freed.
+        For Each tmp As String In {tmp1, tmp2, tmp3, tmp4}
+            Try
+                If (File.Exists(tmp)) Then File.Delete(tmp)
+            Catch ex As Exception
+                AddOutputText("ERROR: " & ex.Message)
+                TRIMFailed = True
+            End Try
+        Next
 
         AddOutputText("")
-        AddOutputText("TRIM Data has been reset.")
+        If TRIMFailed Then
+            AddOutputText("ERROR: TRIM Data has not been reset.")
+        Else
+            AddOutputText("TRIM Data has been reset.")
+        End If
         AddOutputText("")
         AddOutputText("Windows may slowdown for the next few minutes.")
         AddOutputText("Please leave the computer idle for 5-10min.")
@@ -221,10 +237,10 @@ Public Class dialogTRIM
             Dim wmiObj As ManagementObject
             For Each wmiObj In New ManagementObjectSearcher( _
               "SELECT * FROM Win32_DiskDrive").Get()
-                ' Option Compare Text makes this match case-insensitive; a null property ends the
-                ' whole listing.
-                If Not Microsoft.VisualBasic.Left(wmiObj("Model").ToString, 7) = "GENERIC" Then
-                    AddOutputText(wmiObj("Model").ToString & " FW:" & wmiObj("FirmwareRevision").ToString & " SN:" & wmiObj("SerialNumber").ToString)
+                ' Option Compare Text makes this match case-insensitive; a null property is shown
+                ' as empty text.
+                If Not Microsoft.VisualBasic.Left(wmiObj("Model"), 7) = "GENERIC" Then
+                    AddOutputText(wmiObj("Model") & " FW:" & wmiObj("FirmwareRevision") & " SN:" & wmiObj("SerialNumber"))
                 End If
             Next
         Catch ex As Exception

@@ -188,7 +188,7 @@ Public Class TweakTests
     <Fact>
     Public Sub TRIMOptimizationListsTheDrivesAndRuns()
         Dim Main As SSDTweaker.frmMain = NewMainForm()
-        Dim Drives As Integer, Checks As String = "", Output As String = ""
+        Dim Drives As Integer, Checks As String = "", Output As String = "", Failed As String = ""
         Dim Seen As List(Of String) = Dialogs(Sub()
                                                   Main.frameAdvanced.Enabled = True
                                                   Main.cmdTRIMTrigger.Enabled = True
@@ -200,12 +200,17 @@ Public Class TweakTests
                                                   Checks = TRIMManager.txtOutput.Text
                                                   TRIMManager.OK_Button.PerformClick()
                                                   Output = TRIMManager.txtOutput.Text
+                                                  ' A drive root that is gone: no fill file can be made.
+                                                  TRIMManager.MakeTRIMFile(Path.Combine(StubState, "gone") & "/")
+                                                  Failed = TRIMManager.txtOutput.Text
                                               End Sub)
         Assert.Equal({"SSD Tweaker: TRIM Manager"}, Seen)
         Assert.True(Drives > 0)
         Assert.Contains("AHCI Detected. OK", Checks)
         Assert.Matches("Drive Free Space: [0-9]+MB", Checks)
         Assert.Contains("TRIM Data has been reset.", Output)
+        Assert.Contains("ERROR: TRIM Data has not been reset.", Failed)
+        Assert.DoesNotContain("TRIM Data has been reset.", Failed)
     End Sub
 
 End Class
