@@ -287,7 +287,9 @@ Partial Friend Class frmMain
                 CurrentStatus(RegKeyName & " set to: " & CStr(RegKeyValue))
 
                 ' set the thing
-                My.Computer.Registry.LocalMachine.OpenSubKey(RegKeyPath, True).SetValue(RegKeyName, RegKeyValue)
+                Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey(RegKeyPath, True)
+                    Key.SetValue(RegKeyName, RegKeyValue)
+                End Using
             End If
         Catch ex As Exception
             ' A missing key makes OpenSubKey return Nothing. The resulting exception is reported
@@ -301,7 +303,9 @@ Partial Friend Class frmMain
             If DontSave = True Then
             Else
                 ' set the thing
-                My.Computer.Registry.LocalMachine.OpenSubKey(RegKeyPath, True).SetValue(RegKeyName, RegKeyValue)
+                Using Key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey(RegKeyPath, True)
+                    Key.SetValue(RegKeyName, RegKeyValue)
+                End Using
 
                 ' Shown only after a successful write, unlike SaveValueDWORD.
                 CurrentStatus(RegKeyName & " set to: " & RegKeyValue)
@@ -323,10 +327,10 @@ Partial Friend Class frmMain
                     Exit Sub
                 End If
 
-                ' Shell returns without waiting. Config and stop/start therefore run on their own,
-                ' and the status line reports that the commands were issued, not that sc.exe
-                ' succeeded.
-                Shell("sc.exe config " & ServiceName & " start= " & StartupType, AppWinStyle.Hide)
+                ' The config command is waited for, so a service is no longer disabled when it is
+                ' started. Stop/start then runs on its own, and the status line reports that the
+                ' commands were issued, not that sc.exe succeeded.
+                Shell("sc.exe config " & ServiceName & " start= " & StartupType, AppWinStyle.Hide, True)
                 ' Any startup type other than "disabled" also starts the service at once.
                 If StartupType = "disabled" Then
                     Shell("sc.exe stop " & ServiceName, AppWinStyle.Hide)
