@@ -30,9 +30,9 @@ Module LanguageModule
                 ' Clearing first keeps repeated calls from stacking duplicate entries. It also
                 ' resets SelectedIndex to -1, which the check below relies on.
                 .Clear()
-                ' The order of these Add calls fixes each item's index: English is 0, Deutsch 1,
-                ' through 正體中文 at 9. Each string must equal a Case label in LanguageLoad, apart
-                ' from letter case. Otherwise choosing that item loads nothing.
+                ' The combo is Sorted, so an item's index follows its text, not the order of these
+                ' Add calls: Deutsch is 0, English 1. Each string must equal a Case label in
+                ' LanguageLoad, apart from letter case. Otherwise choosing that item loads nothing.
                 .Add("English")
                 .Add("Deutsch")
                 .Add("Italiano")
@@ -54,7 +54,7 @@ Module LanguageModule
             ' A value of -1 here means the name matched no item. Clear reset the index, and the
             ' Text assignment above found nothing to select.
             If frmMain.CboLanguage.SelectedIndex = -1 Then
-                ' Index 1 is the second item added above, "Deutsch", not the first. This line runs
+                ' Index 1 is "English", the default language, in the sorted list. This line runs
                 ' only when UseLanguage matched no item. By then LanguageLoad has already been
                 ' called with that same unmatched name, so no Case ran and LanguageText still
                 ' holds whatever the previous load left. Setting SelectedIndex in code raises the
