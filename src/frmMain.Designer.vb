@@ -46,7 +46,7 @@ Partial Class frmMain
         Me.lblLanguageStatus = New System.Windows.Forms.ToolStripStatusLabel()
         Me.CboLanguage = New System.Windows.Forms.ComboBox()
         Me.mnuMainMenu = New System.Windows.Forms.MenuStrip()
-        Me.mnnMainMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem()
         Me.cmdDefault = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem()
@@ -566,19 +566,19 @@ Partial Class frmMain
         '
         'mnuMainMenu
         '
-        Me.mnuMainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnnMainMenu, Me.AboutToolStripMenuItem})
+        Me.mnuMainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.AboutToolStripMenuItem})
         Me.mnuMainMenu.Location = New System.Drawing.Point(0, 0)
         Me.mnuMainMenu.Name = "mnuMainMenu"
         Me.mnuMainMenu.Size = New System.Drawing.Size(894, 24)
         Me.mnuMainMenu.TabIndex = 38
         Me.mnuMainMenu.Text = "mnuMainMenu"
         '
-        'mnnMainMenu
+        'mnuFile
         '
-        Me.mnnMainMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmdDefault, Me.ToolStripSeparator2, Me.mnuExit})
-        Me.mnnMainMenu.Name = "mnnMainMenu"
-        Me.mnnMainMenu.Size = New System.Drawing.Size(37, 20)
-        Me.mnnMainMenu.Text = "&File"
+        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmdDefault, Me.ToolStripSeparator2, Me.mnuExit})
+        Me.mnuFile.Name = "mnuFile"
+        Me.mnuFile.Size = New System.Drawing.Size(37, 20)
+        Me.mnuFile.Text = "&File"
         '
         'cmdDefault
         '

@@ -12,7 +12,7 @@ Partial Friend Class frmMain
     ''' only that control.
     ''' </summary>
     Public Sub GetSettingsFromReg()
-        Dim PreFetchReg As RegistryKey = Nothing
+        Dim LocalMachine As RegistryKey = Nothing
         Dim registryValue As Int32
         Dim registryDWORDValue As Decimal
         Dim registryDWORDValueRaw As Int32
@@ -21,7 +21,7 @@ Partial Friend Class frmMain
 
         Try
             'Get Registry Hive
-            PreFetchReg = My.Computer.Registry.LocalMachine
+            LocalMachine = My.Computer.Registry.LocalMachine
         Catch ex As Exception
             ' Nothing for now
         End Try
@@ -30,7 +30,7 @@ Partial Friend Class frmMain
             ' Keys are opened writable, so without write access to HKLM the read throws and is
             ' swallowed. A failed read leaves the variable at 0 and selects the first entry. A
             ' missing value gives -1, which clears the selection.
-            registryDWORDValueRaw = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", True).GetValue("EnablePrefetcher", "-1")
+            registryDWORDValueRaw = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", True).GetValue("EnablePrefetcher", "-1")
         Catch ex As Exception
             ' Nothing for now
         End Try
@@ -50,7 +50,7 @@ Partial Friend Class frmMain
 
         'Get Superfetch from reg
         Try
-            registryValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", True).GetValue("EnableSuperfetch", "-1")
+            registryValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", True).GetValue("EnableSuperfetch", "-1")
         Catch ex As Exception
             '  Nothing for now
         End Try
@@ -71,7 +71,7 @@ Partial Friend Class frmMain
         Try
             ' The Finally block runs even when the read fails. It then matches whatever value the
             ' variable kept from the previous read, not this read's default.
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", True).GetValue("EnableBootTrace", "0")
+            registryDWORDValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management\PrefetchParameters", True).GetValue("EnableBootTrace", "0")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -85,7 +85,7 @@ Partial Friend Class frmMain
 
         'Get Unload DLLs from the reg
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).GetValue("AlwaysUnloadDLL", "0")
+            registryDWORDValue = LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).GetValue("AlwaysUnloadDLL", "0")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -99,7 +99,7 @@ Partial Friend Class frmMain
 
         'Get Clear PageFiles from the reg
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("ClearPageFileAtShutdown", "0")
+            registryDWORDValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("ClearPageFileAtShutdown", "0")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -116,7 +116,7 @@ Partial Friend Class frmMain
             ' The default 2 matches no case, so a missing value leaves the box as it was. The
             ' mapping is inverted: 0 checks the box and 1 clears it, and the same holds for the
             ' next three reads.
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("LargeSystemCache", "2")
+            registryDWORDValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("LargeSystemCache", "2")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -130,7 +130,7 @@ Partial Friend Class frmMain
 
         'Get Disable Paging Executive value from the reg
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("DisablePagingExecutive", "2")
+            registryDWORDValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management", True).GetValue("DisablePagingExecutive", "2")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -144,7 +144,7 @@ Partial Friend Class frmMain
 
         'Get NTFS Memory usage from the reg
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True).GetValue("NtfsMemoryUsage", "0")
+            registryDWORDValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True).GetValue("NtfsMemoryUsage", "0")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -161,7 +161,7 @@ Partial Friend Class frmMain
 
         'Get Disable Last Access Update from the reg
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True).GetValue("NtfsDisableLastAccessUpdate", "2")
+            registryDWORDValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True).GetValue("NtfsDisableLastAccessUpdate", "2")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -175,7 +175,7 @@ Partial Friend Class frmMain
 
         'Get Disable 8.3 name creation from the reg
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True).GetValue("NtfsDisable8dot3NameCreation", "2")
+            registryDWORDValue = LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\FileSystem", True).GetValue("NtfsDisable8dot3NameCreation", "2")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -193,7 +193,7 @@ Partial Friend Class frmMain
         ' box but shows it checked. The string Case labels are compared numerically with the
         ' Decimal. Start 0 falls to Case Else.
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("System\CurrentControlSet\Services\srservice", True).GetValue("Start", "5")
+            registryDWORDValue = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\srservice", True).GetValue("Start", "5")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -217,7 +217,7 @@ Partial Friend Class frmMain
         ' Get Indexer Service state from the reg (XP ONLY)
         registryDWORDValue = 5
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("System\CurrentControlSet\Services\CiSvc", True).GetValue("Start", "5")
+            registryDWORDValue = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\CiSvc", True).GetValue("Start", "5")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -241,7 +241,7 @@ Partial Friend Class frmMain
         ' Get Indexer Service state from the reg
         registryDWORDValue = 5
         Try
-            registryDWORDValue = PreFetchReg.OpenSubKey("System\CurrentControlSet\Services\Wsearch", True).GetValue("Start", "5")
+            registryDWORDValue = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\Wsearch", True).GetValue("Start", "5")
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -371,7 +371,7 @@ Partial Friend Class frmMain
     ''' </summary>
     Public Sub GetAdvancedCurrent()
         Dim registryString As String = ""
-        Dim Path As RegistryKey = My.Computer.Registry.LocalMachine
+        Dim LocalMachine As RegistryKey = My.Computer.Registry.LocalMachine
 
         'Get Resume from Hibernate Advanced setting status from the registry.
         Try
@@ -386,7 +386,7 @@ Partial Friend Class frmMain
         Try
             ' A missing Start value yields "0", which lands in Case Else and disables the box. A
             ' value of 1 or 2 shows checked; 3 (manual) and 4 (disabled) show unchecked.
-            registryString = Path.OpenSubKey("System\CurrentControlSet\Services\AeLookupSvc", True).GetValue("Start", "0").ToString()
+            registryString = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\AeLookupSvc", True).GetValue("Start", "0").ToString()
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -409,7 +409,7 @@ Partial Friend Class frmMain
             ' Cleared inside each Try so a failed read falls to Case Else instead of reusing the
             ' previous service's value. The first read relies on the initial "".
             registryString = ""
-            registryString = Path.OpenSubKey("System\CurrentControlSet\Services\UxSms", True).GetValue("Start", "0").ToString()
+            registryString = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\UxSms", True).GetValue("Start", "0").ToString()
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -430,7 +430,7 @@ Partial Friend Class frmMain
         ''Get TabletPC service state from the reg
         Try
             registryString = ""
-            registryString = Path.OpenSubKey("System\CurrentControlSet\Services\TabletInputService", True).GetValue("Start", "0").ToString()
+            registryString = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\TabletInputService", True).GetValue("Start", "0").ToString()
         Catch ex As Exception
             '  Nothing for now
         Finally
@@ -451,7 +451,7 @@ Partial Friend Class frmMain
         ''Get Themes service state from the reg
         Try
             registryString = ""
-            registryString = Path.OpenSubKey("System\CurrentControlSet\Services\Themes", True).GetValue("Start", "0").ToString()
+            registryString = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\Themes", True).GetValue("Start", "0").ToString()
 
         Catch ex As Exception
             '  Nothing for now
@@ -473,7 +473,7 @@ Partial Friend Class frmMain
         ''Get WebClient service state from the reg
         Try
             registryString = ""
-            registryString = Path.OpenSubKey("System\CurrentControlSet\Services\WebClient", True).GetValue("Start", "0").ToString()
+            registryString = LocalMachine.OpenSubKey("System\CurrentControlSet\Services\WebClient", True).GetValue("Start", "0").ToString()
         Catch ex As Exception
             '  Nothing for now
         Finally

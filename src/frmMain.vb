@@ -64,7 +64,7 @@ Partial Friend Class frmMain
     Friend WithEvents lblToolbarStatus As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents CboLanguage As System.Windows.Forms.ComboBox
     Friend WithEvents mnuMainMenu As System.Windows.Forms.MenuStrip
-    Friend WithEvents mnnMainMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmdDefault As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
