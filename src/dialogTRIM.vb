@@ -184,7 +184,7 @@ Public Class dialogTRIM
         For Each drive As DriveInfo In DriveInfo.GetDrives
             Dim DriveSize As String
             If drive.IsReady And drive.DriveType = DriveType.Fixed Then
-                DriveSize = CStr((GetTotalSpace(drive.RootDirectory.ToString))) & "GB"
+                DriveSize = CStr(GetTotalSpace(drive.RootDirectory.ToString)) & "GB"
                 cboDriveList.Items.Add(drive.RootDirectory.ToString & " - " & _
                                        drive.VolumeLabel.ToString & " (" & _
                                        DriveSize & ") =  - " & drive.DriveFormat)

@@ -294,7 +294,7 @@ Partial Friend Class frmMain
         Catch ex As Exception
             ' A missing key makes OpenSubKey return Nothing. The resulting exception is reported
             ' here, and no value is written.
-            GeneralError("SaveValueDWORD (" & RegKeyName & "): ", Err().GetException)
+            GeneralError("SaveValueDWORD (" & RegKeyName & "): ", ex)
         End Try
     End Sub
 
@@ -311,7 +311,7 @@ Partial Friend Class frmMain
                 CurrentStatus(RegKeyName & " set to: " & RegKeyValue)
             End If
         Catch ex As Exception
-            GeneralError("SaveValueMULTI (" & RegKeyName & "): ", Err().GetException)
+            GeneralError("SaveValueMULTI (" & RegKeyName & "): ", ex)
         End Try
     End Sub
 
